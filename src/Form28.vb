@@ -77,6 +77,7 @@ Public Class Form28
         mondaisu = 0
         marusu = 0
         matigaisu = 0
+        handankai = 1 '問題を出すまでは判定しない
         Label7.Text = ""
         Label9.Text = ""
         Label11.Text = ""

@@ -22,7 +22,7 @@ Public Class Form54
     Dim matigaisu As Integer '''出題されて間違えた数
 
     ''' <summary>
-    ''' Starts at 0, so answers are judged even before the first question is drawn.
+    ''' Starts at 1, so nothing is judged before the first question is drawn.
     ''' </summary>
     Dim handankai As Integer '' 0なら問題が発生し未答え 1なら答え済み
 
@@ -43,6 +43,7 @@ Public Class Form54
         mondaisu = 0
         marusu = 0
         matigaisu = 0
+        handankai = 1 '問題を出すまでは判定しない
         Label7.Text = ""
         Label9.Text = ""
         Label11.Text = ""

@@ -39,6 +39,7 @@ Public Class Form55
         ' mondaisu counts questions drawn, not questions answered.
         Label5.Text = "問題をクリックして下さい" : mondaisu = 0
         marusu = 0 : matigaisu = 0
+        handankai = 1 '問題を出すまでは判定しない
         Label7.Text = "" : Label9.Text = "" : Label11.Text = ""
 
         ' These lines overwrite whatever Form43 held, so each new Form55 resets the thresholds to

@@ -45,6 +45,7 @@ Public Class Form56
         mondaisu = 0
         marusu = 0
         matigaisu = 0
+        handankai = 1 '問題を出すまでは判定しない
 
         Label7.Text = ""
         Label9.Text = ""
@@ -223,7 +224,7 @@ Public Class Form56
         d(54, 2) = "接線"
         d(54, 3) = "せっせん"
         d(55, 1) = "直角三角形で斜辺の長さをc，他の２辺をaとbとするとc²=(　　　　　)が成り立つ。半角で"
-        d(55, 2) = "a²＋b²"
+        d(55, 2) = "a²+b²"
         d(55, 3) = "b²+a²"
         d(56, 1) = "三平方の定理は(　　　　　　)の定理ともいう。"
         d(56, 2) = "ピタゴラス"

@@ -46,6 +46,7 @@ Public Class Form57
         mondaisu = 0
         marusu = 0
         matigaisu = 0
+        handankai = 1 '問題を出すまでは判定しない
         Label7.Text = "" '問題数 
         Label9.Text = "" '正答数
         Label11.Text = "" '誤答数

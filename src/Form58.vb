@@ -53,6 +53,7 @@ Public Class Form58
         mondaisu = 0
         marusu = 0
         matigaisu = 0
+        handankai = 1 '問題を出すまでは判定しない
         Label7.Text = ""
         Label9.Text = ""
         Label11.Text = ""

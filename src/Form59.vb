@@ -57,6 +57,7 @@ Public Class Form59
         mondaisu = 0
         marusu = 0
         matigaisu = 0
+        handankai = 1 '問題を出すまでは判定しない
         Label7.Text = ""
         Label9.Text = ""
         Label11.Text = ""
@@ -151,9 +152,9 @@ Public Class Form59
         Label7.Text = Str(mondaisu)
         Label4.Text = ""
         Randomize()
-        ' Assigning to Integer rounds to nearest, so syurui is 0 to 5, with 0 and 5 half as likely
-        ' as 1 to 4.
-        syurui = Rnd() * 5
+        ' Assigning to Integer rounds to nearest, so syurui is 0 to 6, with 0 and 6 half as likely
+        ' as 1 to 5; 6 falls to Case Else.
+        syurui = Rnd() * 6
         Select Case syurui
 
             Case 0
