@@ -71,9 +71,9 @@ Partial Public Class Form1
         ' well inside Integer.
         tmojih2 = Val(tmoji1) * 60 * 60 + Val(tmoji2) * 60 + Val(tmoji3)
         ' This is the number of seconds since start-up. The clock restarts at midnight while
-        ' tmojih1 does not, so after midnight the difference is negative and none of the checks
-        ' below match.
+        ' tmojih1 does not, so after midnight a day's seconds are added back.
         tmojisa = tmojih2 - tmojih1
+        If tmojisa < 0 Then tmojisa = tmojisa + 86400
 
         'デバッグ用ラベル表示
         Form43.Label6.Text = Str(tmojih2)
@@ -88,7 +88,7 @@ Partial Public Class Form1
                 ' loop, and Timer1 keeps ticking during it. A second tick in the same second then
                 ' finds kaisu already moved and does not open another box.
                 kaisu = 2
-                MessageBox.Show("20分が経過しました。集中して頑張ろう！")
+                MessageBox.Show("15分が経過しました。集中して頑張ろう！")
                 kaisu = 2
 
             End If

@@ -262,7 +262,7 @@ Public Class Form54
         d(69, 1) = "連立方程式で，一方の文字を式を足したり引いたりして消去して解を解く方法を(　　　　)という。"
         d(69, 2) = "加減法"
         d(69, 3) = "かげんほう"
-        d(70, 1) = "連立方程式で，一方の文字を式を代入して消去して解を解く方法を(　　　　)という。加減法"
+        d(70, 1) = "連立方程式で，一方の文字を式を代入して消去して解を解く方法を(　　　　)という。"
         d(70, 2) = "代入法"
         d(70, 3) = "だいにゅうほう"
         d(71, 1) = "yはxの関数でy=ax+bのように，yがxの１次式で表されるとき，yはxの(　　　　　)であるという。"
@@ -427,6 +427,8 @@ Public Class Form54
         End If
     End Sub
     Public Sub question()
+        ' With every row solved there is nothing left to draw, and handankai stays 1.
+        If qm < 1 Then Exit Sub
         handankai = 0
         ' Every click of Button1 counts a question, even when the previous one was left
         ' unanswered. That stops the mondaisu = marusu reward checks from ever matching again.

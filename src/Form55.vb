@@ -547,6 +547,8 @@ Public Class Form55
     End Sub
 
     Sub question()
+        ' With every row solved there is nothing left to draw, and handankai stays 1.
+        If qm < 1 Then Exit Sub
         ' Reopens checking for the new question; see the guard in seitouhandan.
         handankai = 0
         mondaisu = mondaisu + 1

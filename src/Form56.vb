@@ -506,6 +506,8 @@ Public Class Form56
     ''' was solved.
     ''' </summary>
     Sub question()
+        ' With every row solved there is nothing left to draw, and handankai stays 1.
+        If qm < 1 Then Exit Sub
         handankai = 0
         ' Counted on every draw, so skipped questions also raise the total used by the reward
         ' checks.

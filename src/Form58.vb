@@ -221,6 +221,8 @@ Public Class Form58
         Label4.Text = ""
         Label2.Text = ""
         Label13.Text = ""
+        Label16.Text = ""
+        Label18.Text = ""
         ' picclear hides every diagram so that only the one chosen below is visible; the hint
         ' lookup in seitouhandan depends on that.
         picclear()

@@ -50,6 +50,13 @@ Public Class DrillTests
                 Assert.Equal(prompts, Enumerable.Range(1, rows - 1).Select(Function(i) table(i, 1)))
                 Press(drill, "Button1")
                 Assert.Equal("問題数はあと" & Str(rows - 1), Ctl(drill, "Label12").Text)
+                For i = 2 To rows
+                    Answer(drill, "TextBox1", CStr(Field(drill, "scmoji")))
+                    Press(drill, "Button1")
+                Next
+                Answer(drill, "TextBox1", "")
+                Press(drill, "Button1")
+                Assert.Equal(Str(rows).Trim(), Shown(drill, "Label9"))
             End Sub)
     End Sub
 
