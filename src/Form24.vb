@@ -99,9 +99,9 @@ Public Class Form24
         Form43.TextBox2.Text = "40"
         Form43.TextBox3.Text = "50"
 
-        marusuti1 = CInt(Val(Form43.TextBox1.Text))
-        marusuti2 = CInt(Val(Form43.TextBox2.Text))
-        marusuti3 = CInt(Val(Form43.TextBox3.Text))
+        marusuti1 = Val(Form43.TextBox1.Text)
+        marusuti2 = Val(Form43.TextBox2.Text)
+        marusuti3 = Val(Form43.TextBox3.Text)
 
         '+++++++++++++++++++++++++++++++++++++++++++++
     End Sub
@@ -138,9 +138,9 @@ Public Class Form24
 
         ' The thresholds are read again from Form43 on every check, so changes made there apply at
         ' once. Text that Val cannot parse gives 0.
-        marusuti1 = CInt(Val(Form43.TextBox1.Text))
-        marusuti2 = CInt(Val(Form43.TextBox2.Text))
-        marusuti3 = CInt(Val(Form43.TextBox3.Text))
+        marusuti1 = Val(Form43.TextBox1.Text)
+        marusuti2 = Val(Form43.TextBox2.Text)
+        marusuti3 = Val(Form43.TextBox3.Text)
 
         kotae = TextBox1.Text      'キーボードで入力した答えを呼び出し、代入する
 
@@ -241,18 +241,18 @@ Public Class Form24
 
         ' Randomize reseeds from the system timer each time a problem is built.
         Randomize()
-        ' CInt rounds Rnd()*20-10 to a whole number from -10 to 10. Zero is replaced by 2, so 2
-        ' comes up more often than the other coefficients.
-        ataia = CInt(Rnd() * 20 - 10)
+        ' Assigning Rnd()*20-10 to an Integer rounds it to a whole number from -10 to 10. Zero is
+        ' replaced by 2, so 2 comes up more often than the other coefficients.
+        ataia = Rnd() * 20 - 10
         If ataia = 0 Then ataia = 2
-        ' CInt(Rnd()*2) gives an exponent of 0, 1 or 2. Each product exponent is therefore 0 to 4.
-        ataiaa = CInt(Rnd() * 2)
-        ataiaf = CInt(Rnd() * 2)
+        ' Rnd()*2 rounds to an exponent of 0, 1 or 2. Each product exponent is therefore 0 to 4.
+        ataiaa = Rnd() * 2
+        ataiaf = Rnd() * 2
 
-        ataib = CInt(Rnd() * 20 - 10)
+        ataib = Rnd() * 20 - 10
         If ataib = 0 Then ataib = 2
-        ataibb = CInt(Rnd() * 2)
-        ataibf = CInt(Rnd() * 2)
+        ataibb = Rnd() * 2
+        ataibf = Rnd() * 2
 
         ' If all four exponents are 0, the problem would have no letters at all, so a² and a are
         ' forced in.

@@ -556,11 +556,11 @@ Public Class Form55
         Label4.Text = ""
         Randomize()             'いろいろの所で，乱数が使われるのでその前の準備
 
-        ' Rnd is in [0,1), so with qm=130 the sum runs from 1 up to just under 130, and CInt
-        ' rounds it to 1..130, the live rows. Rows 1 and qm get about half the chance of the
-        ' others, because only half a step rounds to them. Example: Rnd=0.5 gives 65.5, which CInt
-        ' rounds to the even 66. With qm=1 the result is always 1.
-        qma = CInt(Rnd() * (qm - 1) + 1)
+        ' Rnd is in [0,1), so with qm=130 the sum runs from 1 up to just under 130, and the
+        ' Integer assignment rounds it to 1..130, the live rows. Rows 1 and qm get about half the
+        ' chance of the others, because only half a step rounds to them. Example: Rnd=0.5 gives
+        ' 65.5, which rounds to the even 66. With qm=1 the result is always 1.
+        qma = Rnd() * (qm - 1) + 1
         Label2.Text = d(qma, 1)
 
         scmoji = d(qma, 2) : scmoji2 = d(qma, 3)

@@ -56,9 +56,9 @@ Public Class Form56
         Form43.TextBox1.Text = "50"
         Form43.TextBox2.Text = "55"
         Form43.TextBox3.Text = "61"
-        marusuti1 = CInt(Val(Form43.TextBox1.Text))
-        marusuti2 = CInt(Val(Form43.TextBox2.Text))
-        marusuti3 = CInt(Val(Form43.TextBox3.Text))
+        marusuti1 = Val(Form43.TextBox1.Text)
+        marusuti2 = Val(Form43.TextBox2.Text)
+        marusuti3 = Val(Form43.TextBox3.Text)
 
 
         d(1, 1) = "単項式や多項式の積の形で表された式を，かっこをはずして１つの多項式にすることを(　　　)するという。"
@@ -437,9 +437,9 @@ Public Class Form56
     Sub seitouhandan()
         ' Read again on every answer, so changes made in Form43 apply from the next answer. Val
         ' gives 0 for non-numeric text.
-        marusuti1 = CInt(Val(Form43.TextBox1.Text))
-        marusuti2 = CInt(Val(Form43.TextBox2.Text))
-        marusuti3 = CInt(Val(Form43.TextBox3.Text))
+        marusuti1 = Val(Form43.TextBox1.Text)
+        marusuti2 = Val(Form43.TextBox2.Text)
+        marusuti3 = Val(Form43.TextBox3.Text)
         kotae = TextBox1.Text
         ' The longest stored answer is 12 characters, so 22 or more is rejected outright. Such
         ' input counts neither as right nor as wrong.
@@ -516,10 +516,10 @@ Public Class Form56
         Label4.Text = ""
 
         Randomize()
-        ' Gives a row from 1 to qm. For qm = 61, Rnd()*60+1 lies in [1, 61), and CInt rounds that
-        ' to 1..61. Rows 1 and 61 each get about half the chance of the others. This needs qm >=
-        ' 1.
-        qma = CInt(Rnd() * (qm - 1) + 1)
+        ' Gives a row from 1 to qm. For qm = 61, Rnd()*60+1 lies in [1, 61), and the Integer
+        ' assignment rounds that to 1..61. Rows 1 and 61 each get about half the chance of the
+        ' others. This needs qm >= 1.
+        qma = Rnd() * (qm - 1) + 1
         Label2.Text = d(qma, 1)
         scmoji = d(qma, 2)
         scmoji2 = d(qma, 3)

@@ -56,9 +56,9 @@ Public Class Form57
         Form43.TextBox1.Text = "30"
         Form43.TextBox2.Text = "40"
         Form43.TextBox3.Text = "50"
-        marusuti1 = CInt(Val(Form43.TextBox1.Text))
-        marusuti2 = CInt(Val(Form43.TextBox2.Text))
-        marusuti3 = CInt(Val(Form43.TextBox3.Text))
+        marusuti1 = Val(Form43.TextBox1.Text)
+        marusuti2 = Val(Form43.TextBox2.Text)
+        marusuti3 = Val(Form43.TextBox3.Text)
     End Sub
     Private Sub TextBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyDown
         'Enterキーを押したときは解答チェック
@@ -68,9 +68,9 @@ Public Class Form57
         End If
     End Sub
     Public Sub seitouhandan()
-        marusuti1 = CInt(Val(Form43.TextBox1.Text))
-        marusuti2 = CInt(Val(Form43.TextBox2.Text))
-        marusuti3 = CInt(Val(Form43.TextBox3.Text))
+        marusuti1 = Val(Form43.TextBox1.Text)
+        marusuti2 = Val(Form43.TextBox2.Text)
+        marusuti3 = Val(Form43.TextBox3.Text)
         ' Thresholds are re-read from Form43 on every check, so edits there apply to the next
         ' answer. Input of 11 or more characters is refused without judging and is not counted as
         ' a mistake.
@@ -169,14 +169,14 @@ Public Class Form57
         '係数は選ばない
         Select Case ooki
             Case 1
-                ' Rnd is in [0,1) and CInt rounds, so the result is -10..10. Zero is replaced by 2
-                ' so the x term always appears.
-                ataia = CInt(Rnd() * 20 - 10) 'ターゲット値
+                ' Rnd is in [0,1) and the Integer assignment rounds, so the result is -10..10. Zero
+                ' is replaced by 2 so the x term always appears.
+                ataia = Rnd() * 20 - 10 'ターゲット値
                 If ataia = 0 Then
                     ataia = 2
                 End If
-                ataib = CInt(Rnd() * 20 - 10) 'ターゲット値
-                ataiaa = CInt(Rnd() * 20 - 10) 'ターゲット値
+                ataib = Rnd() * 20 - 10 'ターゲット値
+                ataiaa = Rnd() * 20 - 10 'ターゲット値
                 ' For a=3, x=-2, c=5 the expression is 3x+5 and the answer is -1.
                 ataibb = ataia * ataib + ataiaa
                 Select Case ataia
@@ -206,12 +206,12 @@ Public Class Form57
                 scmoji = LTrim(Str(ataibb))
             Case 2
                 ' Here a is -5..5 and x is -10..10. For a=-2, x=3, c=4 the answer is -2·9+4 = -14.
-                ataia = CInt(Rnd() * 10 - 5) 'ターゲット値
+                ataia = Rnd() * 10 - 5 'ターゲット値
                 If ataia = 0 Then
                     ataia = 2
                 End If
-                ataib = CInt(Rnd() * 20 - 10) 'ターゲット値
-                ataiaa = CInt(Rnd() * 20 - 10) 'ターゲット値
+                ataib = Rnd() * 20 - 10 'ターゲット値
+                ataiaa = Rnd() * 20 - 10 'ターゲット値
                 ataibb = ataia * ataib * ataib + ataiaa
                 Select Case ataia
                     Case Is > 1
@@ -236,18 +236,18 @@ Public Class Form57
                 sc = "x＝" + LTrim(Str(ataib)) + "のとき，" + sa + " の式の値を求めなさい。"
                 scmoji = LTrim(Str(ataibb))
             Case 3
-                ataia = CInt(Rnd() * 10 - 5) 'ターゲット値
+                ataia = Rnd() * 10 - 5 'ターゲット値
                 If ataia = 0 Then
                     ataia = 2
                 End If
-                ataib = CInt(Rnd() * 10 - 5) 'ターゲット値
+                ataib = Rnd() * 10 - 5 'ターゲット値
                 If ataib = 0 Then
                     ataib = 2
                 End If
                 ' In this pattern ataiaa holds x and ataibb holds y, both -7..7; the answer goes
                 ' to seitou.
-                ataibb = CInt(Rnd() * 14 - 7) 'ターゲット値
-                ataiaa = CInt(Rnd() * 14 - 7) 'ターゲット値
+                ataibb = Rnd() * 14 - 7 'ターゲット値
+                ataiaa = Rnd() * 14 - 7 'ターゲット値
                 ' For a=2, b=-3, x=1, y=2 the answer is 2·1 + (-3)·4 = -10.
                 seitou = ataia * ataiaa * ataiaa + ataib * ataibb * ataibb
                 Select Case ataia
